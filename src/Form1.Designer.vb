@@ -1,0 +1,575 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
+        Me.LineShape3 = New Microsoft.VisualBasic.PowerPacks.LineShape()
+        Me.LineShape2 = New Microsoft.VisualBasic.PowerPacks.LineShape()
+        Me.LineShape1 = New Microsoft.VisualBasic.PowerPacks.LineShape()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MmToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GettingDateOfTheSystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GettingTimeOfTheSystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NaturalTimeClockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NaturalTimeClockWithDateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NaturalTimeClockWithUTCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MmToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MmToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MmToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PlaneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.X2SurfaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleTRUEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UTCVisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UTCVisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.X2SurfaceToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleFALSEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleTRUEToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.X2SurfaceToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleFALSEToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleTRUEToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UTCVisibleOffToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UTCVisibleOnToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ICToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AnalogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DigitalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InlinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'ShapeContainer1
+        '
+        Me.ShapeContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.ShapeContainer1.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer1.Name = "ShapeContainer1"
+        Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.LineShape3, Me.LineShape2, Me.LineShape1})
+        Me.ShapeContainer1.Size = New System.Drawing.Size(440, 282)
+        Me.ShapeContainer1.TabIndex = 0
+        Me.ShapeContainer1.TabStop = False
+        '
+        'LineShape3
+        '
+        Me.LineShape3.BorderColor = System.Drawing.SystemColors.Desktop
+        Me.LineShape3.BorderWidth = 8
+        Me.LineShape3.Name = "LineShape3"
+        Me.LineShape3.SelectionColor = System.Drawing.SystemColors.InfoText
+        Me.LineShape3.X1 = 180
+        Me.LineShape3.X2 = 1
+        Me.LineShape3.Y1 = 134
+        Me.LineShape3.Y2 = 282
+        '
+        'LineShape2
+        '
+        Me.LineShape2.BorderColor = System.Drawing.SystemColors.Desktop
+        Me.LineShape2.BorderWidth = 8
+        Me.LineShape2.Name = "LineShape2"
+        Me.LineShape2.SelectionColor = System.Drawing.SystemColors.InfoText
+        Me.LineShape2.X1 = 181
+        Me.LineShape2.X2 = 444
+        Me.LineShape2.Y1 = 135
+        Me.LineShape2.Y2 = 135
+        '
+        'LineShape1
+        '
+        Me.LineShape1.BorderColor = System.Drawing.SystemColors.Desktop
+        Me.LineShape1.BorderWidth = 8
+        Me.LineShape1.Name = "LineShape1"
+        Me.LineShape1.SelectionColor = System.Drawing.SystemColors.InfoText
+        Me.LineShape1.X1 = 181
+        Me.LineShape1.X2 = 181
+        Me.LineShape1.Y1 = 0
+        Me.LineShape1.Y2 = 135
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.BackgroundImage = My.Resources.Resources._101
+        Me.GroupBox1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.GroupBox1.Location = New System.Drawing.Point(191, 28)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(100, 100)
+        Me.GroupBox1.TabIndex = 4
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "(ご*に)5x2"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Arial", 5.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label5.Location = New System.Drawing.Point(6, 64)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(26, 7)
+        Me.Label5.TabIndex = 9
+        Me.Label5.Text = "Label5"
+        '
+        'Label1
+        '
+        Me.Label1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label1.Location = New System.Drawing.Point(6, 22)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(46, 16)
+        Me.Label1.TabIndex = 8
+        Me.Label1.Text = "Label1"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.BackgroundImage = My.Resources.Resources._101
+        Me.GroupBox2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.GroupBox2.Controls.Add(Me.Label7)
+        Me.GroupBox2.Controls.Add(Me.Label3)
+        Me.GroupBox2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.GroupBox2.Location = New System.Drawing.Point(335, 143)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(100, 100)
+        Me.GroupBox2.TabIndex = 5
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "(ななつ*に)7x2"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label7.Location = New System.Drawing.Point(6, 64)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(32, 12)
+        Me.Label7.TabIndex = 9
+        Me.Label7.Text = "Label7"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label3.Location = New System.Drawing.Point(6, 22)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(68, 22)
+        Me.Label3.TabIndex = 8
+        Me.Label3.Text = "Label3"
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.BackgroundImage = My.Resources.Resources._101
+        Me.GroupBox3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.GroupBox3.Controls.Add(Me.Label6)
+        Me.GroupBox3.Controls.Add(Me.Label2)
+        Me.GroupBox3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.GroupBox3.Location = New System.Drawing.Point(10, 81)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(100, 100)
+        Me.GroupBox3.TabIndex = 6
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "(ろく*に)6x2"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Arial", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label6.Location = New System.Drawing.Point(6, 65)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(27, 10)
+        Me.Label6.TabIndex = 9
+        Me.Label6.Text = "Label6"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label2.Location = New System.Drawing.Point(6, 22)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(56, 18)
+        Me.Label2.TabIndex = 8
+        Me.Label2.Text = "Label2"
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.BackgroundImage = My.Resources.Resources._109
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.PlaneToolStripMenuItem, Me.ICToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(440, 24)
+        Me.MenuStrip1.TabIndex = 7
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MmToolStripMenuItem, Me.MmToolStripMenuItem1, Me.MmToolStripMenuItem2, Me.MmToolStripMenuItem3, Me.MmToolStripMenuItem4})
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(28, 20)
+        Me.ToolStripMenuItem1.Text = "..."
+        '
+        'MmToolStripMenuItem
+        '
+        Me.MmToolStripMenuItem.Name = "MmToolStripMenuItem"
+        Me.MmToolStripMenuItem.Size = New System.Drawing.Size(123, 22)
+        Me.MmToolStripMenuItem.Text = "時 48mm"
+        '
+        'MmToolStripMenuItem1
+        '
+        Me.MmToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GettingDateOfTheSystemToolStripMenuItem, Me.GettingTimeOfTheSystemToolStripMenuItem, Me.NaturalTimeClockToolStripMenuItem, Me.NaturalTimeClockWithDateToolStripMenuItem, Me.NaturalTimeClockWithUTCToolStripMenuItem, Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem})
+        Me.MmToolStripMenuItem1.Name = "MmToolStripMenuItem1"
+        Me.MmToolStripMenuItem1.Size = New System.Drawing.Size(123, 22)
+        Me.MmToolStripMenuItem1.Text = "時 24mm"
+        '
+        'GettingDateOfTheSystemToolStripMenuItem
+        '
+        Me.GettingDateOfTheSystemToolStripMenuItem.Name = "GettingDateOfTheSystemToolStripMenuItem"
+        Me.GettingDateOfTheSystemToolStripMenuItem.Size = New System.Drawing.Size(286, 22)
+        Me.GettingDateOfTheSystemToolStripMenuItem.Text = "Getting Date Of The System"
+        '
+        'GettingTimeOfTheSystemToolStripMenuItem
+        '
+        Me.GettingTimeOfTheSystemToolStripMenuItem.Name = "GettingTimeOfTheSystemToolStripMenuItem"
+        Me.GettingTimeOfTheSystemToolStripMenuItem.Size = New System.Drawing.Size(286, 22)
+        Me.GettingTimeOfTheSystemToolStripMenuItem.Text = "Getting Time Of The System"
+        '
+        'NaturalTimeClockToolStripMenuItem
+        '
+        Me.NaturalTimeClockToolStripMenuItem.Name = "NaturalTimeClockToolStripMenuItem"
+        Me.NaturalTimeClockToolStripMenuItem.Size = New System.Drawing.Size(286, 22)
+        Me.NaturalTimeClockToolStripMenuItem.Text = "Natural Time Clock"
+        '
+        'NaturalTimeClockWithDateToolStripMenuItem
+        '
+        Me.NaturalTimeClockWithDateToolStripMenuItem.Name = "NaturalTimeClockWithDateToolStripMenuItem"
+        Me.NaturalTimeClockWithDateToolStripMenuItem.Size = New System.Drawing.Size(286, 22)
+        Me.NaturalTimeClockWithDateToolStripMenuItem.Text = "Natural Time Clock With Date"
+        '
+        'NaturalTimeClockWithUTCToolStripMenuItem
+        '
+        Me.NaturalTimeClockWithUTCToolStripMenuItem.Name = "NaturalTimeClockWithUTCToolStripMenuItem"
+        Me.NaturalTimeClockWithUTCToolStripMenuItem.Size = New System.Drawing.Size(286, 22)
+        Me.NaturalTimeClockWithUTCToolStripMenuItem.Text = "Natural Time Clock with UTC"
+        '
+        'RepresentingEncodedValueForOtherSystemToolStripMenuItem
+        '
+        Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem.Name = "RepresentingEncodedValueForOtherSystemToolStripMenuItem"
+        Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem.Size = New System.Drawing.Size(286, 22)
+        Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem.Text = "Representing Encoded Value For Other..."
+        '
+        'MmToolStripMenuItem2
+        '
+        Me.MmToolStripMenuItem2.Name = "MmToolStripMenuItem2"
+        Me.MmToolStripMenuItem2.Size = New System.Drawing.Size(123, 22)
+        Me.MmToolStripMenuItem2.Text = "時 12mm"
+        '
+        'MmToolStripMenuItem3
+        '
+        Me.MmToolStripMenuItem3.Name = "MmToolStripMenuItem3"
+        Me.MmToolStripMenuItem3.Size = New System.Drawing.Size(123, 22)
+        Me.MmToolStripMenuItem3.Text = "時 6mm"
+        '
+        'MmToolStripMenuItem4
+        '
+        Me.MmToolStripMenuItem4.Name = "MmToolStripMenuItem4"
+        Me.MmToolStripMenuItem4.Size = New System.Drawing.Size(123, 22)
+        Me.MmToolStripMenuItem4.Text = "時 3mm"
+        '
+        'PlaneToolStripMenuItem
+        '
+        Me.PlaneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.X2SurfaceToolStripMenuItem, Me.X2SurfaceToolStripMenuItem1, Me.X2SurfaceToolStripMenuItem2})
+        Me.PlaneToolStripMenuItem.Name = "PlaneToolStripMenuItem"
+        Me.PlaneToolStripMenuItem.Size = New System.Drawing.Size(83, 20)
+        Me.PlaneToolStripMenuItem.Text = "面 SURFACE"
+        '
+        'X2SurfaceToolStripMenuItem
+        '
+        Me.X2SurfaceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleTRUEToolStripMenuItem, Me.VisibleFToolStripMenuItem, Me.UTCVisibleOffToolStripMenuItem, Me.UTCVisibleOnToolStripMenuItem})
+        Me.X2SurfaceToolStripMenuItem.Name = "X2SurfaceToolStripMenuItem"
+        Me.X2SurfaceToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.X2SurfaceToolStripMenuItem.Text = "面 (5 x 2) surface"
+        '
+        'VisibleTRUEToolStripMenuItem
+        '
+        Me.VisibleTRUEToolStripMenuItem.Name = "VisibleTRUEToolStripMenuItem"
+        Me.VisibleTRUEToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.VisibleTRUEToolStripMenuItem.Text = "Visible Off"
+        '
+        'VisibleFToolStripMenuItem
+        '
+        Me.VisibleFToolStripMenuItem.Name = "VisibleFToolStripMenuItem"
+        Me.VisibleFToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.VisibleFToolStripMenuItem.Text = "Visible On"
+        '
+        'UTCVisibleOffToolStripMenuItem
+        '
+        Me.UTCVisibleOffToolStripMenuItem.Name = "UTCVisibleOffToolStripMenuItem"
+        Me.UTCVisibleOffToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.UTCVisibleOffToolStripMenuItem.Text = "UTC Visible Off"
+        '
+        'UTCVisibleOnToolStripMenuItem
+        '
+        Me.UTCVisibleOnToolStripMenuItem.Name = "UTCVisibleOnToolStripMenuItem"
+        Me.UTCVisibleOnToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.UTCVisibleOnToolStripMenuItem.Text = "UTC Visible On"
+        '
+        'X2SurfaceToolStripMenuItem1
+        '
+        Me.X2SurfaceToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleFALSEToolStripMenuItem, Me.VisibleTRUEToolStripMenuItem1})
+        Me.X2SurfaceToolStripMenuItem1.Name = "X2SurfaceToolStripMenuItem1"
+        Me.X2SurfaceToolStripMenuItem1.Size = New System.Drawing.Size(161, 22)
+        Me.X2SurfaceToolStripMenuItem1.Text = "面 (6 x 2) surface"
+        '
+        'VisibleFALSEToolStripMenuItem
+        '
+        Me.VisibleFALSEToolStripMenuItem.Name = "VisibleFALSEToolStripMenuItem"
+        Me.VisibleFALSEToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.VisibleFALSEToolStripMenuItem.Text = "Visible Off"
+        '
+        'VisibleTRUEToolStripMenuItem1
+        '
+        Me.VisibleTRUEToolStripMenuItem1.Name = "VisibleTRUEToolStripMenuItem1"
+        Me.VisibleTRUEToolStripMenuItem1.Size = New System.Drawing.Size(128, 22)
+        Me.VisibleTRUEToolStripMenuItem1.Text = "Visible On"
+        '
+        'X2SurfaceToolStripMenuItem2
+        '
+        Me.X2SurfaceToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleFALSEToolStripMenuItem1, Me.VisibleTRUEToolStripMenuItem2, Me.UTCVisibleOffToolStripMenuItem1, Me.UTCVisibleOnToolStripMenuItem1})
+        Me.X2SurfaceToolStripMenuItem2.Name = "X2SurfaceToolStripMenuItem2"
+        Me.X2SurfaceToolStripMenuItem2.Size = New System.Drawing.Size(161, 22)
+        Me.X2SurfaceToolStripMenuItem2.Text = "面 (7 x 2) surface"
+        '
+        'VisibleFALSEToolStripMenuItem1
+        '
+        Me.VisibleFALSEToolStripMenuItem1.Name = "VisibleFALSEToolStripMenuItem1"
+        Me.VisibleFALSEToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
+        Me.VisibleFALSEToolStripMenuItem1.Text = "Visible Off"
+        '
+        'VisibleTRUEToolStripMenuItem2
+        '
+        Me.VisibleTRUEToolStripMenuItem2.Name = "VisibleTRUEToolStripMenuItem2"
+        Me.VisibleTRUEToolStripMenuItem2.Size = New System.Drawing.Size(154, 22)
+        Me.VisibleTRUEToolStripMenuItem2.Text = "Visible On"
+        '
+        'UTCVisibleOffToolStripMenuItem1
+        '
+        Me.UTCVisibleOffToolStripMenuItem1.Name = "UTCVisibleOffToolStripMenuItem1"
+        Me.UTCVisibleOffToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
+        Me.UTCVisibleOffToolStripMenuItem1.Text = "UTC Visible Off"
+        '
+        'UTCVisibleOnToolStripMenuItem1
+        '
+        Me.UTCVisibleOnToolStripMenuItem1.Name = "UTCVisibleOnToolStripMenuItem1"
+        Me.UTCVisibleOnToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
+        Me.UTCVisibleOnToolStripMenuItem1.Text = "UTC Visible On"
+        '
+        'ICToolStripMenuItem
+        '
+        Me.ICToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AnalogToolStripMenuItem, Me.DigitalToolStripMenuItem, Me.InlinesToolStripMenuItem})
+        Me.ICToolStripMenuItem.Name = "ICToolStripMenuItem"
+        Me.ICToolStripMenuItem.Size = New System.Drawing.Size(81, 20)
+        Me.ICToolStripMenuItem.Text = "アイシー IC"
+        '
+        'AnalogToolStripMenuItem
+        '
+        Me.AnalogToolStripMenuItem.Name = "AnalogToolStripMenuItem"
+        Me.AnalogToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.AnalogToolStripMenuItem.Text = "アイシー (ADC) analog ic "
+        '
+        'DigitalToolStripMenuItem
+        '
+        Me.DigitalToolStripMenuItem.Name = "DigitalToolStripMenuItem"
+        Me.DigitalToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.DigitalToolStripMenuItem.Text = "アイシー (DAC) digital ic"
+        '
+        'InlinesToolStripMenuItem
+        '
+        Me.InlinesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleOffToolStripMenuItem, Me.VisibleOnToolStripMenuItem})
+        Me.InlinesToolStripMenuItem.Name = "InlinesToolStripMenuItem"
+        Me.InlinesToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.InlinesToolStripMenuItem.Text = "In-lines"
+        '
+        'VisibleOffToolStripMenuItem
+        '
+        Me.VisibleOffToolStripMenuItem.Name = "VisibleOffToolStripMenuItem"
+        Me.VisibleOffToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.VisibleOffToolStripMenuItem.Text = "Visible Off"
+        '
+        'VisibleOnToolStripMenuItem
+        '
+        Me.VisibleOnToolStripMenuItem.Name = "VisibleOnToolStripMenuItem"
+        Me.VisibleOnToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.VisibleOnToolStripMenuItem.Text = "Visible On"
+        '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        Me.Timer1.Interval = 1000
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Label4.Font = New System.Drawing.Font("MS PGothic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.ForeColor = System.Drawing.SystemColors.Desktop
+        Me.Label4.Image = My.Resources.Resources._101
+        Me.Label4.Location = New System.Drawing.Point(288, 5)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(49, 13)
+        Me.Label4.TabIndex = 8
+        Me.Label4.Text = "Label4"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.BackColor = System.Drawing.Color.Aquamarine
+        Me.Label8.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.Label8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label8.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label8.Location = New System.Drawing.Point(291, 109)
+        Me.Label8.Name = "Label8"
+        Me.Label8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Label8.Size = New System.Drawing.Size(40, 16)
+        Me.Label8.TabIndex = 9
+        Me.Label8.Text = "UTC8"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.BackColor = System.Drawing.Color.Aquamarine
+        Me.Label9.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.Label9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(163, Byte))
+        Me.Label9.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label9.Location = New System.Drawing.Point(289, 242)
+        Me.Label9.Name = "Label9"
+        Me.Label9.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Label9.Size = New System.Drawing.Size(40, 16)
+        Me.Label9.TabIndex = 10
+        Me.Label9.Text = "UTC9"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 18.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = My.Resources.Resources._102
+        Me.ClientSize = New System.Drawing.Size(440, 282)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.Controls.Add(Me.ShapeContainer1)
+        Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "clockworks-studio.example 24mm Natural Time Clock"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape3 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MmToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MmToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MmToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MmToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlaneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X2SurfaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleTRUEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X2SurfaceToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X2SurfaceToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleFALSEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleTRUEToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleFALSEToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleTRUEToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ICToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnalogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DigitalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InlinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GettingDateOfTheSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GettingTimeOfTheSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NaturalTimeClockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents NaturalTimeClockWithDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents NaturalTimeClockWithUTCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents RepresentingEncodedValueForOtherSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UTCVisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UTCVisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UTCVisibleOffToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UTCVisibleOnToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+
+End Class
