@@ -40,6 +40,10 @@ Public Class Form1Tests
         Assert.InRange((expected - CDate(text)).TotalSeconds, -1.0, 2.0)
     End Sub
 
+    Private Shared Sub AssertTimeOfDayNear(ByVal text As String)
+        Assert.InRange((Now.TimeOfDay - TimeSpan.Parse(text)).TotalSeconds, -1.0, 2.0)
+    End Sub
+
     <Fact>
     Public Sub StartsWithAllLabelsHiddenAndNoMaximize()
         Using form As Form1 = Shown()
@@ -59,7 +63,7 @@ Public Class Form1Tests
             Assert.Equal(DateString, label4.Text)
 
             Click(form, "GettingTimeOfTheSystemToolStripMenuItem")
-            Assert.InRange((Now.TimeOfDay - TimeSpan.Parse(label4.Text)).TotalSeconds, -1.0, 2.0)
+            AssertTimeOfDayNear(label4.Text)
 
             Click(form, "RepresentingEncodedValueForOtherSystemToolStripMenuItem")
             AssertNear(Now, label4.Text)
@@ -87,7 +91,7 @@ Public Class Form1Tests
 
             WaitForTick(form)
             For i As Integer = 1 To 3
-                Assert.InRange((Now.TimeOfDay - TimeSpan.Parse(Find(form, "Label" & i).Text)).TotalSeconds, -1.0, 2.0)
+                AssertTimeOfDayNear(Find(form, "Label" & i).Text)
                 AssertNear(Now, Find(form, "Label" & (i + 4)).Text)
             Next
             AssertNear(DateTime.UtcNow, Find(form, "Label8").Text)
