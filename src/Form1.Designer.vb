@@ -39,17 +39,17 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MmToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Time48mmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Time24mmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GettingDateOfTheSystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GettingTimeOfTheSystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NaturalTimeClockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NaturalTimeClockWithDateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NaturalTimeClockWithUTCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MmToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MmToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MmToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Time12mmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Time6mmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Time3mmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlaneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.X2SurfaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VisibleTRUEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -241,23 +241,23 @@ Partial Class Form1
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MmToolStripMenuItem, Me.MmToolStripMenuItem1, Me.MmToolStripMenuItem2, Me.MmToolStripMenuItem3, Me.MmToolStripMenuItem4})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Time48mmToolStripMenuItem, Me.Time24mmToolStripMenuItem, Me.Time12mmToolStripMenuItem, Me.Time6mmToolStripMenuItem, Me.Time3mmToolStripMenuItem})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(28, 20)
         Me.ToolStripMenuItem1.Text = "..."
         '
-        'MmToolStripMenuItem
+        'Time48mmToolStripMenuItem
         '
-        Me.MmToolStripMenuItem.Name = "MmToolStripMenuItem"
-        Me.MmToolStripMenuItem.Size = New System.Drawing.Size(123, 22)
-        Me.MmToolStripMenuItem.Text = "時 48mm"
+        Me.Time48mmToolStripMenuItem.Name = "Time48mmToolStripMenuItem"
+        Me.Time48mmToolStripMenuItem.Size = New System.Drawing.Size(123, 22)
+        Me.Time48mmToolStripMenuItem.Text = "時 48mm"
         '
-        'MmToolStripMenuItem1
+        'Time24mmToolStripMenuItem
         '
-        Me.MmToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GettingDateOfTheSystemToolStripMenuItem, Me.GettingTimeOfTheSystemToolStripMenuItem, Me.NaturalTimeClockToolStripMenuItem, Me.NaturalTimeClockWithDateToolStripMenuItem, Me.NaturalTimeClockWithUTCToolStripMenuItem, Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem})
-        Me.MmToolStripMenuItem1.Name = "MmToolStripMenuItem1"
-        Me.MmToolStripMenuItem1.Size = New System.Drawing.Size(123, 22)
-        Me.MmToolStripMenuItem1.Text = "時 24mm"
+        Me.Time24mmToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GettingDateOfTheSystemToolStripMenuItem, Me.GettingTimeOfTheSystemToolStripMenuItem, Me.NaturalTimeClockToolStripMenuItem, Me.NaturalTimeClockWithDateToolStripMenuItem, Me.NaturalTimeClockWithUTCToolStripMenuItem, Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem})
+        Me.Time24mmToolStripMenuItem.Name = "Time24mmToolStripMenuItem"
+        Me.Time24mmToolStripMenuItem.Size = New System.Drawing.Size(123, 22)
+        Me.Time24mmToolStripMenuItem.Text = "時 24mm"
         '
         'GettingDateOfTheSystemToolStripMenuItem
         '
@@ -295,23 +295,23 @@ Partial Class Form1
         Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem.Size = New System.Drawing.Size(286, 22)
         Me.RepresentingEncodedValueForOtherSystemToolStripMenuItem.Text = "Representing Encoded Value For Other..."
         '
-        'MmToolStripMenuItem2
+        'Time12mmToolStripMenuItem
         '
-        Me.MmToolStripMenuItem2.Name = "MmToolStripMenuItem2"
-        Me.MmToolStripMenuItem2.Size = New System.Drawing.Size(123, 22)
-        Me.MmToolStripMenuItem2.Text = "時 12mm"
+        Me.Time12mmToolStripMenuItem.Name = "Time12mmToolStripMenuItem"
+        Me.Time12mmToolStripMenuItem.Size = New System.Drawing.Size(123, 22)
+        Me.Time12mmToolStripMenuItem.Text = "時 12mm"
         '
-        'MmToolStripMenuItem3
+        'Time6mmToolStripMenuItem
         '
-        Me.MmToolStripMenuItem3.Name = "MmToolStripMenuItem3"
-        Me.MmToolStripMenuItem3.Size = New System.Drawing.Size(123, 22)
-        Me.MmToolStripMenuItem3.Text = "時 6mm"
+        Me.Time6mmToolStripMenuItem.Name = "Time6mmToolStripMenuItem"
+        Me.Time6mmToolStripMenuItem.Size = New System.Drawing.Size(123, 22)
+        Me.Time6mmToolStripMenuItem.Text = "時 6mm"
         '
-        'MmToolStripMenuItem4
+        'Time3mmToolStripMenuItem
         '
-        Me.MmToolStripMenuItem4.Name = "MmToolStripMenuItem4"
-        Me.MmToolStripMenuItem4.Size = New System.Drawing.Size(123, 22)
-        Me.MmToolStripMenuItem4.Text = "時 3mm"
+        Me.Time3mmToolStripMenuItem.Name = "Time3mmToolStripMenuItem"
+        Me.Time3mmToolStripMenuItem.Size = New System.Drawing.Size(123, 22)
+        Me.Time3mmToolStripMenuItem.Text = "時 3mm"
         '
         'PlaneToolStripMenuItem
         '
@@ -530,11 +530,11 @@ Partial Class Form1
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MmToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MmToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MmToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MmToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Time48mmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Time24mmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Time12mmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Time6mmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Time3mmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PlaneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents X2SurfaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VisibleTRUEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

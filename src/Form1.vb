@@ -1,5 +1,5 @@
 Public Class Form1
-    Private Sub MmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MmToolStripMenuItem.Click
+    Private Sub Time48mmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Time48mmToolStripMenuItem.Click
 
     End Sub
 
