@@ -51,19 +51,19 @@ Partial Class Form1
         Me.Time6mmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Time3mmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlaneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.X2SurfaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleTRUEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UTCVisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UTCVisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.X2SurfaceToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleFALSEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleTRUEToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.X2SurfaceToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleFALSEToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleTRUEToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UTCVisibleOffToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UTCVisibleOnToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface5x2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface5x2VisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface5x2VisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface5x2UTCVisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface5x2UTCVisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface6x2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface6x2VisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface6x2VisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface7x2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface7x2VisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface7x2VisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface7x2UTCVisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Surface7x2UTCVisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ICToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AnalogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DigitalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -315,91 +315,91 @@ Partial Class Form1
         '
         'PlaneToolStripMenuItem
         '
-        Me.PlaneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.X2SurfaceToolStripMenuItem, Me.X2SurfaceToolStripMenuItem1, Me.X2SurfaceToolStripMenuItem2})
+        Me.PlaneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Surface5x2ToolStripMenuItem, Me.Surface6x2ToolStripMenuItem, Me.Surface7x2ToolStripMenuItem})
         Me.PlaneToolStripMenuItem.Name = "PlaneToolStripMenuItem"
         Me.PlaneToolStripMenuItem.Size = New System.Drawing.Size(83, 20)
         Me.PlaneToolStripMenuItem.Text = "面 SURFACE"
         '
-        'X2SurfaceToolStripMenuItem
+        'Surface5x2ToolStripMenuItem
         '
-        Me.X2SurfaceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleTRUEToolStripMenuItem, Me.VisibleFToolStripMenuItem, Me.UTCVisibleOffToolStripMenuItem, Me.UTCVisibleOnToolStripMenuItem})
-        Me.X2SurfaceToolStripMenuItem.Name = "X2SurfaceToolStripMenuItem"
-        Me.X2SurfaceToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
-        Me.X2SurfaceToolStripMenuItem.Text = "面 (5 x 2) surface"
+        Me.Surface5x2ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Surface5x2VisibleOffToolStripMenuItem, Me.Surface5x2VisibleOnToolStripMenuItem, Me.Surface5x2UTCVisibleOffToolStripMenuItem, Me.Surface5x2UTCVisibleOnToolStripMenuItem})
+        Me.Surface5x2ToolStripMenuItem.Name = "Surface5x2ToolStripMenuItem"
+        Me.Surface5x2ToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.Surface5x2ToolStripMenuItem.Text = "面 (5 x 2) surface"
         '
-        'VisibleTRUEToolStripMenuItem
+        'Surface5x2VisibleOffToolStripMenuItem
         '
-        Me.VisibleTRUEToolStripMenuItem.Name = "VisibleTRUEToolStripMenuItem"
-        Me.VisibleTRUEToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.VisibleTRUEToolStripMenuItem.Text = "Visible Off"
+        Me.Surface5x2VisibleOffToolStripMenuItem.Name = "Surface5x2VisibleOffToolStripMenuItem"
+        Me.Surface5x2VisibleOffToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface5x2VisibleOffToolStripMenuItem.Text = "Visible Off"
         '
-        'VisibleFToolStripMenuItem
+        'Surface5x2VisibleOnToolStripMenuItem
         '
-        Me.VisibleFToolStripMenuItem.Name = "VisibleFToolStripMenuItem"
-        Me.VisibleFToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.VisibleFToolStripMenuItem.Text = "Visible On"
+        Me.Surface5x2VisibleOnToolStripMenuItem.Name = "Surface5x2VisibleOnToolStripMenuItem"
+        Me.Surface5x2VisibleOnToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface5x2VisibleOnToolStripMenuItem.Text = "Visible On"
         '
-        'UTCVisibleOffToolStripMenuItem
+        'Surface5x2UTCVisibleOffToolStripMenuItem
         '
-        Me.UTCVisibleOffToolStripMenuItem.Name = "UTCVisibleOffToolStripMenuItem"
-        Me.UTCVisibleOffToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.UTCVisibleOffToolStripMenuItem.Text = "UTC Visible Off"
+        Me.Surface5x2UTCVisibleOffToolStripMenuItem.Name = "Surface5x2UTCVisibleOffToolStripMenuItem"
+        Me.Surface5x2UTCVisibleOffToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface5x2UTCVisibleOffToolStripMenuItem.Text = "UTC Visible Off"
         '
-        'UTCVisibleOnToolStripMenuItem
+        'Surface5x2UTCVisibleOnToolStripMenuItem
         '
-        Me.UTCVisibleOnToolStripMenuItem.Name = "UTCVisibleOnToolStripMenuItem"
-        Me.UTCVisibleOnToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.UTCVisibleOnToolStripMenuItem.Text = "UTC Visible On"
+        Me.Surface5x2UTCVisibleOnToolStripMenuItem.Name = "Surface5x2UTCVisibleOnToolStripMenuItem"
+        Me.Surface5x2UTCVisibleOnToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface5x2UTCVisibleOnToolStripMenuItem.Text = "UTC Visible On"
         '
-        'X2SurfaceToolStripMenuItem1
+        'Surface6x2ToolStripMenuItem
         '
-        Me.X2SurfaceToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleFALSEToolStripMenuItem, Me.VisibleTRUEToolStripMenuItem1})
-        Me.X2SurfaceToolStripMenuItem1.Name = "X2SurfaceToolStripMenuItem1"
-        Me.X2SurfaceToolStripMenuItem1.Size = New System.Drawing.Size(161, 22)
-        Me.X2SurfaceToolStripMenuItem1.Text = "面 (6 x 2) surface"
+        Me.Surface6x2ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Surface6x2VisibleOffToolStripMenuItem, Me.Surface6x2VisibleOnToolStripMenuItem})
+        Me.Surface6x2ToolStripMenuItem.Name = "Surface6x2ToolStripMenuItem"
+        Me.Surface6x2ToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.Surface6x2ToolStripMenuItem.Text = "面 (6 x 2) surface"
         '
-        'VisibleFALSEToolStripMenuItem
+        'Surface6x2VisibleOffToolStripMenuItem
         '
-        Me.VisibleFALSEToolStripMenuItem.Name = "VisibleFALSEToolStripMenuItem"
-        Me.VisibleFALSEToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
-        Me.VisibleFALSEToolStripMenuItem.Text = "Visible Off"
+        Me.Surface6x2VisibleOffToolStripMenuItem.Name = "Surface6x2VisibleOffToolStripMenuItem"
+        Me.Surface6x2VisibleOffToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.Surface6x2VisibleOffToolStripMenuItem.Text = "Visible Off"
         '
-        'VisibleTRUEToolStripMenuItem1
+        'Surface6x2VisibleOnToolStripMenuItem
         '
-        Me.VisibleTRUEToolStripMenuItem1.Name = "VisibleTRUEToolStripMenuItem1"
-        Me.VisibleTRUEToolStripMenuItem1.Size = New System.Drawing.Size(128, 22)
-        Me.VisibleTRUEToolStripMenuItem1.Text = "Visible On"
+        Me.Surface6x2VisibleOnToolStripMenuItem.Name = "Surface6x2VisibleOnToolStripMenuItem"
+        Me.Surface6x2VisibleOnToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.Surface6x2VisibleOnToolStripMenuItem.Text = "Visible On"
         '
-        'X2SurfaceToolStripMenuItem2
+        'Surface7x2ToolStripMenuItem
         '
-        Me.X2SurfaceToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleFALSEToolStripMenuItem1, Me.VisibleTRUEToolStripMenuItem2, Me.UTCVisibleOffToolStripMenuItem1, Me.UTCVisibleOnToolStripMenuItem1})
-        Me.X2SurfaceToolStripMenuItem2.Name = "X2SurfaceToolStripMenuItem2"
-        Me.X2SurfaceToolStripMenuItem2.Size = New System.Drawing.Size(161, 22)
-        Me.X2SurfaceToolStripMenuItem2.Text = "面 (7 x 2) surface"
+        Me.Surface7x2ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Surface7x2VisibleOffToolStripMenuItem, Me.Surface7x2VisibleOnToolStripMenuItem, Me.Surface7x2UTCVisibleOffToolStripMenuItem, Me.Surface7x2UTCVisibleOnToolStripMenuItem})
+        Me.Surface7x2ToolStripMenuItem.Name = "Surface7x2ToolStripMenuItem"
+        Me.Surface7x2ToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.Surface7x2ToolStripMenuItem.Text = "面 (7 x 2) surface"
         '
-        'VisibleFALSEToolStripMenuItem1
+        'Surface7x2VisibleOffToolStripMenuItem
         '
-        Me.VisibleFALSEToolStripMenuItem1.Name = "VisibleFALSEToolStripMenuItem1"
-        Me.VisibleFALSEToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
-        Me.VisibleFALSEToolStripMenuItem1.Text = "Visible Off"
+        Me.Surface7x2VisibleOffToolStripMenuItem.Name = "Surface7x2VisibleOffToolStripMenuItem"
+        Me.Surface7x2VisibleOffToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface7x2VisibleOffToolStripMenuItem.Text = "Visible Off"
         '
-        'VisibleTRUEToolStripMenuItem2
+        'Surface7x2VisibleOnToolStripMenuItem
         '
-        Me.VisibleTRUEToolStripMenuItem2.Name = "VisibleTRUEToolStripMenuItem2"
-        Me.VisibleTRUEToolStripMenuItem2.Size = New System.Drawing.Size(154, 22)
-        Me.VisibleTRUEToolStripMenuItem2.Text = "Visible On"
+        Me.Surface7x2VisibleOnToolStripMenuItem.Name = "Surface7x2VisibleOnToolStripMenuItem"
+        Me.Surface7x2VisibleOnToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface7x2VisibleOnToolStripMenuItem.Text = "Visible On"
         '
-        'UTCVisibleOffToolStripMenuItem1
+        'Surface7x2UTCVisibleOffToolStripMenuItem
         '
-        Me.UTCVisibleOffToolStripMenuItem1.Name = "UTCVisibleOffToolStripMenuItem1"
-        Me.UTCVisibleOffToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
-        Me.UTCVisibleOffToolStripMenuItem1.Text = "UTC Visible Off"
+        Me.Surface7x2UTCVisibleOffToolStripMenuItem.Name = "Surface7x2UTCVisibleOffToolStripMenuItem"
+        Me.Surface7x2UTCVisibleOffToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface7x2UTCVisibleOffToolStripMenuItem.Text = "UTC Visible Off"
         '
-        'UTCVisibleOnToolStripMenuItem1
+        'Surface7x2UTCVisibleOnToolStripMenuItem
         '
-        Me.UTCVisibleOnToolStripMenuItem1.Name = "UTCVisibleOnToolStripMenuItem1"
-        Me.UTCVisibleOnToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
-        Me.UTCVisibleOnToolStripMenuItem1.Text = "UTC Visible On"
+        Me.Surface7x2UTCVisibleOnToolStripMenuItem.Name = "Surface7x2UTCVisibleOnToolStripMenuItem"
+        Me.Surface7x2UTCVisibleOnToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.Surface7x2UTCVisibleOnToolStripMenuItem.Text = "UTC Visible On"
         '
         'ICToolStripMenuItem
         '
@@ -536,15 +536,15 @@ Partial Class Form1
     Friend WithEvents Time6mmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Time3mmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PlaneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents X2SurfaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleTRUEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents X2SurfaceToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents X2SurfaceToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleFALSEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleTRUEToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleFALSEToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleTRUEToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface5x2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface5x2VisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface5x2VisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface6x2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface7x2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface6x2VisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface6x2VisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface7x2VisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface7x2VisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ICToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AnalogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DigitalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -567,9 +567,9 @@ Partial Class Form1
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents RepresentingEncodedValueForOtherSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UTCVisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UTCVisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UTCVisibleOffToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UTCVisibleOnToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface5x2UTCVisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface5x2UTCVisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface7x2UTCVisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Surface7x2UTCVisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -3,30 +3,27 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' This item is the "Visible Off" entry under the 5 x 2 surface menu, so it hides GroupBox1.
-    ''' </summary>
-    Private Sub VisibleTRUEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleTRUEToolStripMenuItem.Click
+    Private Sub Surface5x2VisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface5x2VisibleOffToolStripMenuItem.Click
         GroupBox1.Visible = False
     End Sub
 
-    Private Sub VisibleFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleFToolStripMenuItem.Click
+    Private Sub Surface5x2VisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface5x2VisibleOnToolStripMenuItem.Click
         GroupBox1.Visible = True
     End Sub
 
-    Private Sub VisibleFALSEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleFALSEToolStripMenuItem.Click
+    Private Sub Surface6x2VisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface6x2VisibleOffToolStripMenuItem.Click
         GroupBox3.Visible = False
     End Sub
 
-    Private Sub VisibleTRUEToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleTRUEToolStripMenuItem1.Click
+    Private Sub Surface6x2VisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface6x2VisibleOnToolStripMenuItem.Click
         GroupBox3.Visible = True
     End Sub
 
-    Private Sub VisibleFALSEToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleFALSEToolStripMenuItem1.Click
+    Private Sub Surface7x2VisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface7x2VisibleOffToolStripMenuItem.Click
         GroupBox2.Visible = False
     End Sub
 
-    Private Sub VisibleTRUEToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleTRUEToolStripMenuItem2.Click
+    Private Sub Surface7x2VisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface7x2VisibleOnToolStripMenuItem.Click
         GroupBox2.Visible = True
     End Sub
 
@@ -143,19 +140,19 @@ Public Class Form1
         Label4.Visible = True
     End Sub
 
-    Private Sub UTCVisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UTCVisibleOffToolStripMenuItem.Click
+    Private Sub Surface5x2UTCVisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface5x2UTCVisibleOffToolStripMenuItem.Click
         Label8.Visible = False
     End Sub
 
-    Private Sub UTCVisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UTCVisibleOnToolStripMenuItem.Click
+    Private Sub Surface5x2UTCVisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface5x2UTCVisibleOnToolStripMenuItem.Click
         Label8.Visible = True
     End Sub
 
-    Private Sub UTCVisibleOffToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UTCVisibleOffToolStripMenuItem1.Click
+    Private Sub Surface7x2UTCVisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface7x2UTCVisibleOffToolStripMenuItem.Click
         Label9.Visible = False
     End Sub
 
-    Private Sub UTCVisibleOnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UTCVisibleOnToolStripMenuItem1.Click
+    Private Sub Surface7x2UTCVisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surface7x2UTCVisibleOnToolStripMenuItem.Click
         Label9.Visible = True
     End Sub
 End Class

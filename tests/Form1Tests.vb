@@ -100,11 +100,11 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData("VisibleTRUEToolStripMenuItem", "VisibleFToolStripMenuItem", "GroupBox1")>
-    <InlineData("VisibleFALSEToolStripMenuItem", "VisibleTRUEToolStripMenuItem1", "GroupBox3")>
-    <InlineData("VisibleFALSEToolStripMenuItem1", "VisibleTRUEToolStripMenuItem2", "GroupBox2")>
-    <InlineData("UTCVisibleOffToolStripMenuItem", "UTCVisibleOnToolStripMenuItem", "Label8")>
-    <InlineData("UTCVisibleOffToolStripMenuItem1", "UTCVisibleOnToolStripMenuItem1", "Label9")>
+    <InlineData("Surface5x2VisibleOffToolStripMenuItem", "Surface5x2VisibleOnToolStripMenuItem", "GroupBox1")>
+    <InlineData("Surface6x2VisibleOffToolStripMenuItem", "Surface6x2VisibleOnToolStripMenuItem", "GroupBox3")>
+    <InlineData("Surface7x2VisibleOffToolStripMenuItem", "Surface7x2VisibleOnToolStripMenuItem", "GroupBox2")>
+    <InlineData("Surface5x2UTCVisibleOffToolStripMenuItem", "Surface5x2UTCVisibleOnToolStripMenuItem", "Label8")>
+    <InlineData("Surface7x2UTCVisibleOffToolStripMenuItem", "Surface7x2UTCVisibleOnToolStripMenuItem", "Label9")>
     Public Sub SurfaceItemsHideThenShow(ByVal offItem As String, ByVal onItem As String, ByVal target As String)
         Using form As Form1 = Shown()
             Click(form, "NaturalTimeClockWithUTCToolStripMenuItem")
