@@ -68,8 +68,8 @@ Partial Class Form1
         Me.AnalogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DigitalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InlinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InlinesVisibleOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InlinesVisibleOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -422,22 +422,22 @@ Partial Class Form1
         '
         'InlinesToolStripMenuItem
         '
-        Me.InlinesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VisibleOffToolStripMenuItem, Me.VisibleOnToolStripMenuItem})
+        Me.InlinesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InlinesVisibleOffToolStripMenuItem, Me.InlinesVisibleOnToolStripMenuItem})
         Me.InlinesToolStripMenuItem.Name = "InlinesToolStripMenuItem"
         Me.InlinesToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
         Me.InlinesToolStripMenuItem.Text = "In-lines"
         '
-        'VisibleOffToolStripMenuItem
+        'InlinesVisibleOffToolStripMenuItem
         '
-        Me.VisibleOffToolStripMenuItem.Name = "VisibleOffToolStripMenuItem"
-        Me.VisibleOffToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
-        Me.VisibleOffToolStripMenuItem.Text = "Visible Off"
+        Me.InlinesVisibleOffToolStripMenuItem.Name = "InlinesVisibleOffToolStripMenuItem"
+        Me.InlinesVisibleOffToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.InlinesVisibleOffToolStripMenuItem.Text = "Visible Off"
         '
-        'VisibleOnToolStripMenuItem
+        'InlinesVisibleOnToolStripMenuItem
         '
-        Me.VisibleOnToolStripMenuItem.Name = "VisibleOnToolStripMenuItem"
-        Me.VisibleOnToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
-        Me.VisibleOnToolStripMenuItem.Text = "Visible On"
+        Me.InlinesVisibleOnToolStripMenuItem.Name = "InlinesVisibleOnToolStripMenuItem"
+        Me.InlinesVisibleOnToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
+        Me.InlinesVisibleOnToolStripMenuItem.Text = "Visible On"
         '
         'Timer1
         '
@@ -549,8 +549,8 @@ Partial Class Form1
     Friend WithEvents AnalogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DigitalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InlinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InlinesVisibleOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InlinesVisibleOnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GettingDateOfTheSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GettingTimeOfTheSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NaturalTimeClockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

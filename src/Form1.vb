@@ -63,13 +63,13 @@ Public Class Form1
         GroupBox2.BackColor = Color.LightGray
     End Sub
 
-    Private Sub VisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleOffToolStripMenuItem.Click
+    Private Sub InlinesVisibleOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InlinesVisibleOffToolStripMenuItem.Click
         LineShape1.Visible = False
         LineShape2.Visible = False
         LineShape3.Visible = False
     End Sub
 
-    Private Sub VisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleOnToolStripMenuItem.Click
+    Private Sub InlinesVisibleOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InlinesVisibleOnToolStripMenuItem.Click
         LineShape1.Visible = True
         LineShape2.Visible = True
         LineShape3.Visible = True

@@ -133,9 +133,9 @@ Public Class Form1Tests
     Public Sub InLinesHideThenShowTheThreeLines()
         Using form As Form1 = Shown()
             Dim shapes = CType(Find(form, "ShapeContainer1"), Microsoft.VisualBasic.PowerPacks.ShapeContainer).Shapes
-            Click(form, "VisibleOffToolStripMenuItem")
+            Click(form, "InlinesVisibleOffToolStripMenuItem")
             Assert.All(shapes, Sub(line) Assert.False(line.Visible))
-            Click(form, "VisibleOnToolStripMenuItem")
+            Click(form, "InlinesVisibleOnToolStripMenuItem")
             Assert.Equal(3, shapes.Count)
             Assert.All(shapes, Sub(line) Assert.True(line.Visible))
         End Using
